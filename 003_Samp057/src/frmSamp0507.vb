@@ -1,0 +1,20 @@
+Partial Public Class frmSamp0507
+
+    Public Sub New()
+        MyBase.New()
+
+        InitializeComponent()
+
+    End Sub
+
+    Private Sub cmdCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCalc.Click
+        Dim lngNum(1) As Long
+        Dim cls1 As New Samp05_5.clsSamp0505
+
+        ' CLng throws on empty or non-numeric text; fractions round half to even.
+        lngNum(0) = CLng(txtNum1.Text)
+        lngNum(1) = CLng(txtNum2.Text)
+        txtAns.Text() = CStr(cls1.flngMod(lngNum(0), lngNum(1)))
+    End Sub
+
+End Class
