@@ -40,22 +40,32 @@ Public Class FormTests
         If failure IsNot Nothing Then Throw failure
     End Sub
 
+    ' Types numbers that the form refuses, clicks 剰余計算 and returns the caption of the message box.
+    Private Shared Function MessageCaption(form As Form, num1 As String, num2 As String) As String
+        Dim caption As String = Nothing
+        form.Controls("txtNum1").Text = num1
+        form.Controls("txtNum2").Text = num2
+        ClickModal(DirectCast(form.Controls("cmdCalc"), Button), Sub(box) caption = box.Text)
+        Return caption
+    End Function
+
     <Fact>
-    Public Sub Samp051_GivesRemainder_EmptiesAnswerUnlessDividendNonNegativeAndDivisorPositive()
+    Public Sub Samp051_GivesRemainder_EmptiesAnswerUnlessNumbersWithDividendNonNegativeAndDivisorPositive()
         Using form As New Samp05_1.frmSamp0501
             Assert.Equal("2", Calc(form, "17", "5"))
             Assert.Equal("3", Calc(form, "3", "5"))
+            Assert.Equal("", Calc(form, "abc", "5"))
             Assert.Equal("", Calc(form, "10", "0"))
         End Using
     End Sub
 
     <Fact>
-    Public Sub Samp053_GivesRemainder_ZeroDivisorThrowsOutOfFlngMod()
+    Public Sub Samp053_GivesRemainder_ZeroDivisorShowsMessageAndKeepsAnswer()
         Using form As New Samp05_3.frmSamp0503
             Assert.Equal("2", Calc(form, "17", "5"))
             Assert.Equal("3", Calc(form, "3", "5"))
-            Dim ex = Assert.Throws(Of ArgumentException)(Function() Calc(form, "10", "0"))
-            Assert.Equal("flngMod", ex.TargetSite.Name)
+            Assert.Equal(form.Text, MessageCaption(form, "10", "0"))
+            Assert.Equal("3", form.Controls("txtAns").Text)
         End Using
     End Sub
 
@@ -63,11 +73,7 @@ Public Class FormTests
     Public Sub SampExcp_GivesRemainder_ZeroDivisorShowsMessageAndKeepsAnswer()
         Using form As New SampExcp.frmSampExcp
             Assert.Equal("2", Calc(form, "17", "5"))
-            Dim caption As String = Nothing
-            form.Controls("txtNum1").Text = "10"
-            form.Controls("txtNum2").Text = "0"
-            ClickModal(DirectCast(form.Controls("cmdCalc"), Button), Sub(box) caption = box.Text)
-            Assert.Equal(form.Text, caption)
+            Assert.Equal(form.Text, MessageCaption(form, "10", "0"))
             Assert.Equal("2", form.Controls("txtAns").Text)
         End Using
     End Sub
@@ -88,11 +94,11 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Public Sub Samp0507_SmallerDividendIsAnswer_NegativeDividendThrowsFromClsSamp0505()
+    Public Sub Samp0507_SmallerDividendIsAnswer_NegativeDividendShowsMessageAndKeepsAnswer()
         Using form As New Samp05_7.frmSamp0507
             Assert.Equal("3", Calc(form, "3", "5"))
-            Dim ex = Assert.Throws(Of ArgumentException)(Function() Calc(form, "-1", "5"))
-            Assert.Equal(GetType(Samp05_5.clsSamp0505), ex.TargetSite.DeclaringType)
+            Assert.Equal(form.Text, MessageCaption(form, "-1", "5"))
+            Assert.Equal("3", form.Controls("txtAns").Text)
         End Using
     End Sub
 

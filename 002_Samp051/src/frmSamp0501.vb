@@ -23,9 +23,14 @@ Public Class frmSamp0501
 
         Dim Num(1) As Long
 
-        ' CLng throws on empty or non-numeric text and rounds fractional input.
-        Num(0) = CLng(Me.txtNum1.Text)
-        Num(1) = CLng(Me.txtNum2.Text)
+        ' Empty or non-numeric text empties the answer; CLng rounds fractional input.
+        Try
+            Num(0) = CLng(Me.txtNum1.Text)
+            Num(1) = CLng(Me.txtNum2.Text)
+        Catch exc As System.Exception
+            Me.txtAns.Text = ""
+            Exit Sub
+        End Try
 
         ' A zero divisor would never end the loop below.
         If Num(0) >= 0 And Num(1) > 0 Then

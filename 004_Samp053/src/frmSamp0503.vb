@@ -11,11 +11,16 @@ Public Class frmSamp0503
     Private Sub cmdCalc_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCalc.Click
         Dim vlngNum(1) As Long
 
-        ' CLng throws on non-numeric text, and the starting divisor "0" makes flngMod throw.
-        vlngNum(0) = CLng(Me.txtNum1.Text)
-        vlngNum(1) = CLng(Me.txtNum2.Text)
+        ' Non-numeric text, or a divisor such as the starting "0" that flngMod refuses, shows its message.
+        Try
+            vlngNum(0) = CLng(Me.txtNum1.Text)
+            vlngNum(1) = CLng(Me.txtNum2.Text)
 
-        Me.txtAns.Text = CStr(flngMod(vlngNum(0), vlngNum(1)))
+            Me.txtAns.Text = CStr(flngMod(vlngNum(0), vlngNum(1)))
+        Catch exc As System.Exception
+            MessageBox.Show(exc.Message(), Me.Text, _
+            MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        End Try
 
     End Sub
 
