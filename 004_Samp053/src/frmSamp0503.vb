@@ -9,14 +9,14 @@ Public Class frmSamp0503
     End Sub
 
     Private Sub cmdCalc_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCalc.Click
-        Dim vlngNum(1) As Long
+        Dim lngNum(1) As Long
 
         ' Non-numeric text, or a divisor such as the starting "0" that flngMod refuses, shows its message.
         Try
-            vlngNum(0) = CLng(Me.txtNum1.Text)
-            vlngNum(1) = CLng(Me.txtNum2.Text)
+            lngNum(0) = CLng(Me.txtNum1.Text)
+            lngNum(1) = CLng(Me.txtNum2.Text)
 
-            Me.txtAns.Text = CStr(flngMod(vlngNum(0), vlngNum(1)))
+            Me.txtAns.Text = CStr(flngMod(lngNum(0), lngNum(1)))
         Catch exc As System.Exception
             MessageBox.Show(exc.Message(), Me.Text, _
             MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
