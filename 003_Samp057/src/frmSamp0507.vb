@@ -16,7 +16,7 @@ Partial Public Class frmSamp0507
         Try
             lngNum(0) = CLng(txtNum1.Text)
             lngNum(1) = CLng(txtNum2.Text)
-            txtAns.Text() = CStr(cls1.flngMod(lngNum(0), lngNum(1)))
+            txtAns.Text = CStr(cls1.flngMod(lngNum(0), lngNum(1)))
         Catch exc As System.Exception
             MessageBox.Show(exc.Message(), Me.Text, _
             MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
