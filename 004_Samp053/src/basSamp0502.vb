@@ -3,7 +3,7 @@ Option Explicit On
 
 Module basSamp0502
 
-    Friend Function flngMod(ByVal vlngNum1 As Long, ByVal vlngNum2 As Long) As Object
+    Friend Function flngMod(ByVal vlngNum1 As Long, ByVal vlngNum2 As Long) As Long
 
         ' A negative first value or a divisor below one throws.
         If (vlngNum1 >= 0 And vlngNum2 > 0) Then
